@@ -6,7 +6,7 @@ Imports lorleZo
 
 Module Start
 
-    Private DirProgram As String = System.IO.Path.GetDirectoryName(Assembly.GetExecutingAssembly.GetName.CodeBase)
+    Private DirProgram As String = System.IO.Path.GetDirectoryName(Assembly.GetExecutingAssembly.Location)
 
     Sub Main()
 

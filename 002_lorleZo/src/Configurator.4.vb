@@ -76,20 +76,23 @@ Partial Public Class Configurator
         'Group autostart
         St = Nothing
         Dim FolderStartWindows As String = Environment.GetFolderPath(Environment.SpecialFolder.Startup)
-        If StartWithWindows.Checked Then
-            ' StreamWriter opened on a path replaces any existing file, so saving again leaves a
-            ' single start-up entry.
-            Using Lnk As New IO.StreamWriter(FolderStartWindows & "\iAldato2.lnk")
-                Lnk.WriteLine("32#" & Chr(34) & DirProgram & "\iAldato2.exe" & Chr(34) & Chr(34))
-                Lnk.Flush()
-                Lnk.Close()
-            End Using
-        Else
-            ' Any file in the Startup folder whose path contains "drateTix2.lnk" is removed. If there
-            ' is none, nothing happens.
-            For Each Aut As String In IO.Directory.GetFiles(FolderStartWindows)
-                If Aut.Contains("drateTix2.lnk") Then IO.File.Delete(Aut)
-            Next
+        ' Runs only where the system names a Startup folder.
+        If FolderStartWindows <> String.Empty Then
+            If StartWithWindows.Checked Then
+                ' StreamWriter opened on a path replaces any existing file, so saving again leaves a
+                ' single start-up entry.
+                Using Lnk As New IO.StreamWriter(FolderStartWindows & "\drateTix2.lnk")
+                    Lnk.WriteLine("32#" & Chr(34) & DirProgram & "\drateTix2.exe" & Chr(34) & Chr(34))
+                    Lnk.Flush()
+                    Lnk.Close()
+                End Using
+            Else
+                ' Any file in the Startup folder whose path contains "drateTix2.lnk" is removed. If there
+                ' is none, nothing happens.
+                For Each Aut As String In IO.Directory.GetFiles(FolderStartWindows)
+                    If Aut.Contains("drateTix2.lnk") Then IO.File.Delete(Aut)
+                Next
+            End If
         End If
         MessageBox.Show("Settings saved!", "drateTix 2 Config.", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         Me.Close()

@@ -71,9 +71,9 @@ Partial Public Class Configurator
     Public SettingsOps As Settings
     ''' <summary>
     ''' This field initializer runs once per form instance, before InitializeComponent. The value
-    ''' comes from the assembly's CodeBase, which is a URI rather than a plain local path.
+    ''' is the folder of the assembly's file, a plain local path.
     ''' </summary>
-    Private DirProgram As String = Path.GetDirectoryName(Assembly.GetExecutingAssembly.GetName.CodeBase)
+    Private DirProgram As String = Path.GetDirectoryName(Assembly.GetExecutingAssembly.Location)
 
     'font per tabpages
     Private fntTab As New Font(Font.Name, 16, FontStyle.Bold)

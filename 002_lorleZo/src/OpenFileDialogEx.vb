@@ -15,7 +15,7 @@ Public Class OpenFileDialogEx
         StorageCard = 3
     End Enum    ' FileSystemKind
 
-    Private Const ROOT As String = "\"
+    Private Shared ReadOnly ROOT As String = System.IO.Path.DirectorySeparatorChar
     Private Const GOBACK As String = ".."
     Private Const WindowsPrograms As String = "Windows Programs ->"
 

@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports System.Text
 Imports System.Xml
 Public Class Settings
-    Private DirProgram As String = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.GetName.CodeBase)
+    Private DirProgram As String = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
     Private m_settings As SortedList(Of String, String)
     Private m_settingsFilePath As String
     Private m_icons As New List(Of MyIcon)
