@@ -39,11 +39,52 @@ Public Class ConfiguratorTests
         Assert.False(Form.ClockDigitalDay.Enabled)
         Assert.False(Form.ClockColorSec.Enabled)
         Assert.NotNull(Form.pbTop.Image)
-        Assert.Equal("tmail.exe", Form.HomeBtnLink.Text.Replace("cprog", "tmail"))
+        Assert.Equal("cprog.exe", Form.HomeBtnLink.Text)
         Form.lstHomeButtons.SelectedIndex = 1
         Assert.Equal("b.exe", Form.HomeBtnLink.Text)
         Form.tcConfig.SelectedIndex = 2
         Assert.Equal("3/6", Form.lblNPage.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AHomeButtonKeepsItsEditInItsSlot()
+        ShowOn()
+        Form.lstHomeButtons.SelectedIndex = 1
+        Form.HomeBtnLink.Text = "x.exe"
+        Form.lstHomeButtons.SelectedIndex = 2
+        Assert.Equal("tmail.exe", Form.HomeBtnLink.Text)
+        Form.lstHomeButtons.SelectedIndex = 1
+        Assert.Equal("x.exe", Form.HomeBtnLink.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheChangesAndCloses()
+        ShowOn()
+        Form.ShowFps.Checked = True
+        Form.lstHomeButtons.SelectedIndex = 4
+        Form.HomeBtnLink.Text = "e.exe"
+        Using Saved As New DialogAnswer("drateTix 2 Config.", DialogResult.OK), Sure As New DialogAnswer("Request confirm", DialogResult.No)
+            Form.mniSave.PerformClick()
+            Assert.True(Saved.Answered)
+            Assert.False(Sure.Answered)
+        End Using
+        Assert.False(Form.Visible)
+        Dim Lines() As String = File.ReadAllLines(FilePath)
+        Assert.Contains("ShowFps=True", Lines)
+        Assert.Contains("HomeBtn5Link=e.exe", Lines)
+        Lines = File.ReadAllLines(FilePath & ".bak")
+        Assert.Contains("ShowFps=False", Lines)
+        Assert.Contains("HomeBtn5Link=calendar.exe", Lines)
+    End Sub
+
+    <Fact>
+    Public Sub ExitAnsweredNoKeepsTheFormOpen()
+        ShowOn()
+        Using Sure As New DialogAnswer("Request confirm", DialogResult.No)
+            Form.mniExit.PerformClick()
+            Assert.True(Sure.Answered)
+        End Using
+        Assert.True(Form.Visible)
     End Sub
 
 End Class

@@ -1,3 +1,6 @@
+' The forms are driven on one test thread at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Answers a message box or dialog with the given caption from a timer on the test's thread, so
 ''' that no test waits on one; Answered tells whether one came up.
