@@ -49,12 +49,20 @@ Public Class ConfiguratorTests
     <Fact>
     Public Sub AHomeButtonKeepsItsEditInItsSlot()
         ShowOn()
+        Dim Img As String = Path.Combine(Path.GetDirectoryName(FilePath), "x.png")
+        Using Bmp As New Bitmap(4, 4)
+            Bmp.Save(Img, Imaging.ImageFormat.Png)
+        End Using
         Form.lstHomeButtons.SelectedIndex = 1
         Form.HomeBtnLink.Text = "x.exe"
+        Form.HomeBtnImm.Text = Img
+        Assert.NotNull(Form.pctHomeBtn.Image)
         Form.lstHomeButtons.SelectedIndex = 2
         Assert.Equal("tmail.exe", Form.HomeBtnLink.Text)
+        Assert.Null(Form.pctHomeBtn.Image)
         Form.lstHomeButtons.SelectedIndex = 1
         Assert.Equal("x.exe", Form.HomeBtnLink.Text)
+        Assert.NotNull(Form.pctHomeBtn.Image)
     End Sub
 
     <Fact>
