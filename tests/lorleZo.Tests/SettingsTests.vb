@@ -50,41 +50,50 @@ Public Class SettingsTests
         Assert.False(New Settings(FilePath).Load())
     End Sub
 
-    <Fact>
-    Public Sub SaveKeepsABackupAndIconsComeBack()
+    ''' <summary>
+    ''' Defaults loaded, then FontName changed to Arial and the icon "Calls" added.
+    ''' </summary>
+    Private Function Edited() As Settings
         Dim St As New Settings(FilePath)
         St.Load()
         St.SetSetting("FontName", "Arial")
         St.AddIcon("Calls", "Phone", "", "cprog.exe", "-n 1", True, Color.Blue)
-        St.Save()
+        Return St
+    End Function
+
+    ''' <summary>
+    ''' Checks that St holds what Edited set.
+    ''' </summary>
+    Private Sub AssertEdited(ByVal St As Settings)
+        Assert.Equal("Arial", St.GetSetting("FontName"))
+        Assert.Equal(96, St.GetSetting("IconWidth"))
+        AssertIcon(St.Icons.Single(), "Calls", "Phone", "", "cprog.exe", "-n 1", True, Color.Blue)
+    End Sub
+
+    <Fact>
+    Public Sub SaveKeepsABackupAndIconsComeBack()
+        Edited().Save()
         Assert.Contains("FontName=Calibri", File.ReadAllLines(FilePath & ".bak"))
         Dim Again As New Settings(FilePath)
         Assert.True(Again.Load())
-        Assert.Equal("Arial", Again.GetSetting("FontName"))
-        AssertIcon(Again.Icons.Single(), "Calls", "Phone", "", "cprog.exe", "-n 1", True, Color.Blue)
+        AssertEdited(Again)
     End Sub
 
     <Fact>
     Public Sub TheXmlFormatIsReadAndConverted()
-        Dim St As New Settings(FilePath)
-        St.Load()
-        St.SetSetting("FontName", "Arial")
-        St.AddIcon("Calls", "Phone", "", "cprog.exe", "-n", True, Color.Blue)
+        Dim St As Settings = Edited()
         St.SaveXML()
         Assert.StartsWith("<?xml", File.ReadAllText(FilePath))
-
         Dim FromXml As New Settings(FilePath)
         Assert.True(FromXml.LoadXML())
-        Assert.Equal("Arial", FromXml.GetSetting("FontName"))
-        AssertIcon(FromXml.Icons.Single(), "Calls", "Phone", "", "cprog.exe", "-n", True, Color.Blue)
+        AssertEdited(FromXml)
 
         ' LoadXML saved the file as key=value lines, so it is written as XML again.
         St.SaveXML()
         Dim Converted As New Settings(FilePath)
         Assert.True(Converted.Load())
         Assert.Contains("FontName=Arial", File.ReadAllLines(FilePath))
-        Assert.Equal(96, Converted.GetSetting("IconWidth"))
-        AssertIcon(Converted.Icons.Single(), "Calls", "Phone", "", "cprog.exe", "-n", True, Color.Blue)
+        AssertEdited(Converted)
     End Sub
 
     <Fact>
