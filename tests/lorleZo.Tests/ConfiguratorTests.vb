@@ -27,7 +27,7 @@ Public Class ConfiguratorTests
 
     <Fact>
     Public Sub LoadShowsTheSettings()
-        ShowOn("FontName=Verdana", "AnimationsSpeed=40", "ShowFps=True", "ClockColorSec=" & Color.Lime.ToArgb, "ShowClocks=Digital", "HomeBtn2Link=b.exe")
+        ShowOn("FontName=Verdana", "AnimationsSpeed=40", "ShowFps=True", "ClockColorSec=" & Color.Lime.ToArgb, "ShowClocks=Digital", "HomeBtn2Link=b.exe", "IconWidth=80", "ScrollListNumRows=7")
         Assert.Equal("Verdana", Form.FontName.Text)
         Assert.Equal(40, Form.AnimationsSpeed.Value)
         Assert.Equal("Speed (40)", Form.lblAnimationsSpeed.Text)
@@ -44,6 +44,48 @@ Public Class ConfiguratorTests
         Assert.Equal("b.exe", Form.HomeBtnLink.Text)
         Form.tcConfig.SelectedIndex = 2
         Assert.Equal("3/6", Form.lblNPage.Text)
+        Assert.Equal(80, Form.IconWidth.Value)
+        Assert.Equal(7, Form.ScrollListNumRows.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ThemesFontsAndTheDefaultsThatFollowTheTheme()
+        ' The themes lie in the program's folder, the one of lorleZo.dll.
+        Dim DirProgram As String = Path.GetDirectoryName(GetType(Configurator).Assembly.Location)
+        Dim Themes As String = Path.Combine(DirProgram, "themes")
+        Directory.CreateDirectory(Path.Combine(Themes, "Dark"))
+        Directory.CreateDirectory(Path.Combine(Themes, "Light"))
+        Try
+            ShowOn()
+            Assert.Equal({"Dark", "Light"}, Form.DirGfx.Items.Cast(Of String).OrderBy(Function(t) t))
+            Assert.NotEmpty(Form.FontName.Items)
+            Form.DirGfx.Text = "Dark"
+            Using Yes As New DialogAnswer("Request confirm", DialogResult.Yes)
+                Form.tcConfig.SelectedTab = Form.tpHome1
+                Form.BackHomeImageDel.PerformClick()
+                Assert.Equal(Path.Combine(DirProgram, "themes\Dark\Back.png"), Form.BackHomeImage.Text)
+                Form.tcConfig.SelectedTab = Form.tpHome3
+                Form.HomeBtnImmDel.PerformClick()
+                Assert.Equal(Path.Combine(DirProgram, "themes\Dark\Phone.png"), Form.HomeBtnImm.Text)
+                Form.lstHomeButtons.SelectedIndex = 6
+                Form.HomeBtnImm.Text = "x.png"
+                Form.HomeBtnImmDel.PerformClick()
+                Assert.Equal("", Form.HomeBtnImm.Text)
+                Form.lstHomeButtons.SelectedIndex = 1
+                Form.HomeBtnLink.Text = "x.exe"
+                Form.HomeBtnLinkDel.PerformClick()
+                Assert.Equal("tmail.exe", Form.HomeBtnLink.Text)
+                Assert.True(Yes.Answered)
+            End Using
+            Using No As New DialogAnswer("Request confirm", DialogResult.No)
+                Form.tcConfig.SelectedTab = Form.tpHome1
+                Form.TextSignalDel.PerformClick()
+                Assert.True(No.Answered)
+            End Using
+            Assert.Equal("", Form.TextSignal.Text)
+        Finally
+            Directory.Delete(Themes, True)
+        End Try
     End Sub
 
     <Fact>
@@ -67,8 +109,10 @@ Public Class ConfiguratorTests
 
     <Fact>
     Public Sub SaveWritesTheChangesAndCloses()
-        ShowOn()
+        ShowOn("BackIconsImage=" & Path.Combine(Path.GetTempPath(), "i.png"))
         Form.ShowFps.Checked = True
+        Form.tcConfig.SelectedTab = Form.tpPrograms1
+        Form.BackIconsImageDel.PerformClick()
         Form.lstHomeButtons.SelectedIndex = 4
         Form.HomeBtnLink.Text = "e.exe"
         Using Saved As New DialogAnswer("drateTix 2 Config.", DialogResult.OK), Sure As New DialogAnswer("Request confirm", DialogResult.No)
@@ -80,6 +124,7 @@ Public Class ConfiguratorTests
         Dim Lines() As String = File.ReadAllLines(FilePath)
         Assert.Contains("ShowFps=True", Lines)
         Assert.Contains("HomeBtn5Link=e.exe", Lines)
+        Assert.Contains("BackIconsImage=", Lines)
         Lines = File.ReadAllLines(FilePath & ".bak")
         Assert.Contains("ShowFps=False", Lines)
         Assert.Contains("HomeBtn5Link=calendar.exe", Lines)
