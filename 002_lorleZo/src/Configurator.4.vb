@@ -202,23 +202,26 @@ Partial Public Class Configurator
         Me.HomeBtnOpenAnim.Checked = HomeBtnsOpenAnim(i)
         Me.HomeBtnOpenAnimColor.BackColor = HomeBtnsOpenAnimColor(i)
         'Load image
-        If Me.HomeBtnImm.Text <> String.Empty AndAlso IO.File.Exists(Me.HomeBtnImm.Text) Then
-            Dim ImageBmp As Bitmap
-            ' The image is copied into a new bitmap so that the file is not held open after tmpBmp
-            ' is disposed.
-            Using tmpBmp As New Bitmap(Me.HomeBtnImm.Text)
-                ImageBmp = New Bitmap(tmpBmp.Width, tmpBmp.Height)
-                Using g As Graphics = Graphics.FromImage(ImageBmp)
-                    g.Clear(Color.White)
-                    Dim ImgAttr As New System.Drawing.Imaging.ImageAttributes
-                    ' The colour of the top-left pixel becomes transparent, so those pixels show
-                    ' the white background.
-                    ImgAttr.SetColorKey(tmpBmp.GetPixel(0, 0), tmpBmp.GetPixel(0, 0))
-                    g.DrawImage(tmpBmp, New Rectangle(0, 0, ImageBmp.Width, ImageBmp.Height), 0, 0, ImageBmp.Width, ImageBmp.Height, GraphicsUnit.Pixel, ImgAttr)
-                    Me.pctHomeBtn.Image = ImageBmp
+        Try
+            If Me.HomeBtnImm.Text <> String.Empty AndAlso IO.File.Exists(Me.HomeBtnImm.Text) Then
+                Dim ImageBmp As Bitmap
+                ' The image is copied into a new bitmap so that the file is not held open after
+                ' tmpBmp is disposed.
+                Using tmpBmp As New Bitmap(Me.HomeBtnImm.Text)
+                    ImageBmp = New Bitmap(tmpBmp.Width, tmpBmp.Height)
+                    Using g As Graphics = Graphics.FromImage(ImageBmp), ImgAttr As New System.Drawing.Imaging.ImageAttributes
+                        g.Clear(Color.White)
+                        ' The colour of the top-left pixel becomes transparent, so those pixels
+                        ' show the white background.
+                        ImgAttr.SetColorKey(tmpBmp.GetPixel(0, 0), tmpBmp.GetPixel(0, 0))
+                        g.DrawImage(tmpBmp, New Rectangle(0, 0, ImageBmp.Width, ImageBmp.Height), 0, 0, ImageBmp.Width, ImageBmp.Height, GraphicsUnit.Pixel, ImgAttr)
+                        Me.pctHomeBtn.Image = ImageBmp
+                    End Using
                 End Using
-            End Using
-        End If
+            End If
+        Catch ex As Exception
+            ' A file that is no image leaves the preview empty.
+        End Try
         HomeBtnLoad = False
     End Sub
 
@@ -248,9 +251,8 @@ Partial Public Class Configurator
                     Dim ImageBmp As Bitmap
                     Using tmpBmp As New Bitmap(Me.HomeBtnImm.Text)
                         ImageBmp = New Bitmap(tmpBmp.Width, tmpBmp.Height)
-                        Using g As Graphics = Graphics.FromImage(ImageBmp)
+                        Using g As Graphics = Graphics.FromImage(ImageBmp), ImgAttr As New System.Drawing.Imaging.ImageAttributes
                             g.Clear(Color.White)
-                            Dim ImgAttr As New System.Drawing.Imaging.ImageAttributes
                             ImgAttr.SetColorKey(tmpBmp.GetPixel(0, 0), tmpBmp.GetPixel(0, 0))
                             g.DrawImage(tmpBmp, New Rectangle(0, 0, ImageBmp.Width, ImageBmp.Height), 0, 0, ImageBmp.Width, ImageBmp.Height, GraphicsUnit.Pixel, ImgAttr)
                         End Using

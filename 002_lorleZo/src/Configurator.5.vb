@@ -275,9 +275,13 @@ Partial Public Class Configurator
     Public Sub WriteShadowText(ByRef g As Drawing.Graphics, ByVal Txt As String, ByVal Fnt As Drawing.Font, ByVal Col As Drawing.Color, ByVal Shadow As Drawing.Color, ByVal X As Integer, ByVal Y As Integer, ByVal OffsetX As Integer, ByVal OffsetY As Integer)
 
         If OffsetX <> 0 Or OffsetY <> 0 Then
-            g.DrawString(Txt, Fnt, New Drawing.SolidBrush(Shadow), X + OffsetX, Y + OffsetY)
+            Using ShadowBrush As New Drawing.SolidBrush(Shadow)
+                g.DrawString(Txt, Fnt, ShadowBrush, X + OffsetX, Y + OffsetY)
+            End Using
         End If
-        g.DrawString(Txt, Fnt, New Drawing.SolidBrush(Col), X, Y)
+        Using TextBrush As New Drawing.SolidBrush(Col)
+            g.DrawString(Txt, Fnt, TextBrush, X, Y)
+        End Using
 
     End Sub
 

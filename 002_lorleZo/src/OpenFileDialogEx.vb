@@ -217,7 +217,7 @@ Public Class OpenFileDialogEx
             CollRows.Add("0-" & item.Text, item)
         Next Directory
 
-        For Each FileName As String In System.IO.Directory.GetFiles(currentPath, m_filter)
+        For Each FileName As String In System.IO.Directory.GetFiles(currentPath, If(m_filter = String.Empty, "*.*", m_filter))
             Dim item As New ListViewItem(System.IO.Path.GetFileName(FileName))
             Dim Info As New System.IO.FileInfo(FileName)
             item.ImageIndex = FileSystemIcon.File
@@ -252,7 +252,12 @@ Public Class OpenFileDialogEx
         updating = True
         Try
             Cursor.Current = Cursors.WaitCursor
-            UpdateList()
+            Try
+                UpdateList()
+            Catch ex As Exception
+                ' A folder that cannot be listed (access denied, or removed) shows only "..".
+                fileListView.ResumeLayout()
+            End Try
             UpdateSelector()
         Finally
             updating = False

@@ -313,6 +313,8 @@ Public Class Settings
                                 riga = riga.Replace(""" OpenAnimation=""", "|")
                                 riga = riga.Replace(""" OpenAnimationColor=""", "|")
                             End If
+                            ' Decodes what SaveXML escaped, such as "&amp;" back into "&".
+                            riga = System.Net.WebUtility.HtmlDecode(riga)
                             MyStringBuilder.AppendLine(riga)
                         End If
                         riga = sr.ReadLine
@@ -404,7 +406,7 @@ Public Class Settings
                 m_icons.Insert(OldIcon, New MyIcon(.Name, nBitmapName, .Type, .Image, nBitmapImage, .TraspColor, .Link, .LinkArgs, .OpenAnimation, .OpenAnimationColor))
                 .Dispose()
             End With
-            If OldIcon < NewIcon Then
+            If OldIcon <= NewIcon Then
                 ' The insert pushed the original from NewIcon to NewIcon+1.
                 m_icons.RemoveAt(NewIcon + 1)
             Else
@@ -541,9 +543,9 @@ Public Class Settings
             For i As Integer = 0 To m_settings.Count - 1
                 xw.WriteStartElement(Me.m_settings.Keys(i))
                 xw.WriteStartAttribute("Value", String.Empty)
-                ' WriteRaw does not escape text. Double quotes are turned into single quotes so
-                ' they cannot close the attribute early.
-                xw.WriteRaw(m_settings.Values(i).Replace("""", "'"))
+                ' WriteString escapes "&", "<" and quotes, which CheckAndConvertXML decodes.
+                ' Double quotes are turned into single quotes.
+                xw.WriteString(m_settings.Values(i).Replace("""", "'"))
                 xw.WriteEndAttribute()
                 xw.WriteEndElement()
                 xw.WriteString(Environment.NewLine)
@@ -554,19 +556,19 @@ Public Class Settings
             For Each i As MyIcon In m_icons
                 xw.WriteStartElement("Icon")
                 xw.WriteStartAttribute("Name", String.Empty)
-                xw.WriteRaw(i.Name)
+                xw.WriteString(i.Name)
                 xw.WriteEndAttribute()
                 xw.WriteStartAttribute("Type", String.Empty)
-                xw.WriteRaw(i.Type)
+                xw.WriteString(i.Type)
                 xw.WriteEndAttribute()
                 xw.WriteStartAttribute("Image", String.Empty)
-                xw.WriteRaw(i.Image)
+                xw.WriteString(i.Image)
                 xw.WriteEndAttribute()
                 xw.WriteStartAttribute("Link", String.Empty)
-                xw.WriteRaw(i.Link)
+                xw.WriteString(i.Link)
                 xw.WriteEndAttribute()
                 xw.WriteStartAttribute("LinkArgs", String.Empty)
-                xw.WriteRaw(i.LinkArgs.Replace("""", "'"))
+                xw.WriteString(i.LinkArgs.Replace("""", "'"))
                 xw.WriteEndAttribute()
                 xw.WriteStartAttribute("OpenAnimation", String.Empty)
                 xw.WriteRaw(CStr(i.OpenAnimation))

@@ -90,7 +90,9 @@ Public Class ConfiguratorTests
 
     <Fact>
     Public Sub AHomeButtonKeepsItsEditInItsSlot()
-        ShowOn()
+        Dim NoImage As String = Path.Combine(Path.GetDirectoryName(FilePath), "n.png")
+        ShowOn("HomeBtn4Imm=" & NoImage)
+        File.WriteAllText(NoImage, "not an image")
         Dim Img As String = Path.Combine(Path.GetDirectoryName(FilePath), "x.png")
         Using Bmp As New Bitmap(4, 4)
             Bmp.Save(Img, Imaging.ImageFormat.Png)
@@ -105,6 +107,10 @@ Public Class ConfiguratorTests
         Form.lstHomeButtons.SelectedIndex = 1
         Assert.Equal("x.exe", Form.HomeBtnLink.Text)
         Assert.NotNull(Form.pctHomeBtn.Image)
+        ' A file that is no image gives no preview; the button's fields still load.
+        Form.lstHomeButtons.SelectedIndex = 3
+        Assert.Null(Form.pctHomeBtn.Image)
+        Assert.Equal("tmail.exe", Form.HomeBtnLink.Text)
     End Sub
 
     <Fact>

@@ -39,7 +39,8 @@ Public Class DialogTests
         Directory.CreateDirectory(Path.Combine(Dir, "sub"))
         File.WriteAllText(Path.Combine(Dir, "b.txt"), "")
         File.WriteAllText(Path.Combine(Dir, "a.txt"), "")
-        Using Dlg As New OpenFileDialogEx With {.Filter = "*.*", .currentPath = Dir}
+        ' No Filter set: every file is listed.
+        Using Dlg As New OpenFileDialogEx With {.currentPath = Dir}
             Dlg.Show()
             Dim List As ListView = Dlg.Controls.OfType(Of ListView).Single()
             Dim Names = Function() List.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()
@@ -52,6 +53,11 @@ Public Class DialogTests
             Assert.Equal({".."}, Names())
             Activate("..")
             Assert.Equal({"..", "sub", "a.txt", "b.txt"}, Names())
+            ' A folder that can no longer be listed shows only "..", which leads back.
+            Directory.Delete(Path.Combine(Dir, "sub"))
+            Activate("sub")
+            Assert.Equal({".."}, Names())
+            Activate("..")
             Activate("a.txt")
             Assert.Equal(Path.Combine(Dir, "a.txt"), Dlg.FileName)
             Assert.False(Dlg.Visible)

@@ -51,13 +51,14 @@ Public Class SettingsTests
     End Sub
 
     ''' <summary>
-    ''' Defaults loaded, then FontName changed to Arial and the icon "Calls" added.
+    ''' Defaults loaded, then FontName changed to Arial and the icon "Calls" added, with "<" and "&"
+    ''' in its arguments.
     ''' </summary>
     Private Function Edited() As Settings
         Dim St As New Settings(FilePath)
         St.Load()
         St.SetSetting("FontName", "Arial")
-        St.AddIcon("Calls", "Phone", "", "cprog.exe", "-n 1", True, Color.Blue)
+        St.AddIcon("Calls", "Phone", "", "cprog.exe", "-n <1> & 2", True, Color.Blue)
         Return St
     End Function
 
@@ -67,7 +68,7 @@ Public Class SettingsTests
     Private Sub AssertEdited(ByVal St As Settings)
         Assert.Equal("Arial", St.GetSetting("FontName"))
         Assert.Equal(96, St.GetSetting("IconWidth"))
-        AssertIcon(St.Icons.Single(), "Calls", "Phone", "", "cprog.exe", "-n 1", True, Color.Blue)
+        AssertIcon(St.Icons.Single(), "Calls", "Phone", "", "cprog.exe", "-n <1> & 2", True, Color.Blue)
     End Sub
 
     <Fact>
@@ -125,6 +126,9 @@ Public Class SettingsTests
         Assert.Equal({"A", "B", "C"}, Names(Down))
         Dim Up As Settings = Make()
         Up.MoveIcon(3, 1)
+        Assert.Equal({"A", "C", "B", "D"}, Names(Up))
+        ' An icon moved onto its own slot stays as it was.
+        Up.MoveIcon(2, 2)
         Assert.Equal({"A", "C", "B", "D"}, Names(Up))
 
         ' The top-left pixel of an icon's image is its transparent colour.
