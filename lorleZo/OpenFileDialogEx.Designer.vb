@@ -22,8 +22,8 @@ Partial Class OpenFileDialogEx
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(OpenFileDialogEx))
         Me.mnMenu = New System.Windows.Forms.MainMenu()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
+        Me.mniUp = New System.Windows.Forms.MenuItem()
+        Me.mniCancel = New System.Windows.Forms.MenuItem()
         Me.FileSystemIcons = New System.Windows.Forms.ImageList()
         Me.fileListView = New System.Windows.Forms.ListView()
         Me.ctxMenu = New System.Windows.Forms.ContextMenu()
@@ -35,25 +35,25 @@ Partial Class OpenFileDialogEx
         '
         'mnMenu
         '
-        Me.mnMenu.MenuItems.Add(Me.MenuItem1)
-        Me.mnMenu.MenuItems.Add(Me.MenuItem2)
+        Me.mnMenu.MenuItems.Add(Me.mniUp)
+        Me.mnMenu.MenuItems.Add(Me.mniCancel)
         '
-        'MenuItem1
+        'mniUp
         '
-        Me.MenuItem1.Text = "Up"
+        Me.mniUp.Text = "Up"
         '
-        'MenuItem2
+        'mniCancel
         '
-        Me.MenuItem2.Text = "Cancel"
+        Me.mniCancel.Text = "Cancel"
         '
         'FileSystemIcons
         '
         Me.FileSystemIcons.ImageSize = New System.Drawing.Size(64, 64)
         Me.FileSystemIcons.Images.Clear()
-        Me.FileSystemIcons.Images.Add(CType(resources.GetObject("resource"), System.Drawing.Image))
-        Me.FileSystemIcons.Images.Add(CType(resources.GetObject("resource1"), System.Drawing.Image))
-        Me.FileSystemIcons.Images.Add(CType(resources.GetObject("resource2"), System.Drawing.Image))
-        Me.FileSystemIcons.Images.Add(CType(resources.GetObject("resource3"), System.Drawing.Image))
+        Me.FileSystemIcons.Images.Add(CType(resources.GetObject("FileIcon"), System.Drawing.Image))
+        Me.FileSystemIcons.Images.Add(CType(resources.GetObject("FolderIcon"), System.Drawing.Image))
+        Me.FileSystemIcons.Images.Add(CType(resources.GetObject("StorageCardIcon"), System.Drawing.Image))
+        Me.FileSystemIcons.Images.Add(CType(resources.GetObject("BackIcon"), System.Drawing.Image))
         '
         'fileListView
         '
@@ -132,8 +132,8 @@ Partial Class OpenFileDialogEx
 
     Private mnMenu As System.Windows.Forms.MainMenu
     Friend WithEvents FileSystemIcons As System.Windows.Forms.ImageList
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents mniUp As System.Windows.Forms.MenuItem
+    Friend WithEvents mniCancel As System.Windows.Forms.MenuItem
     Private WithEvents fileListView As System.Windows.Forms.ListView
     Private WithEvents FullDir As System.Windows.Forms.TextBox
     Private WithEvents PathSelectorComboBox As System.Windows.Forms.ComboBox

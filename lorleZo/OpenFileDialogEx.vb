@@ -112,7 +112,7 @@ Public Class OpenFileDialogEx
         End If
     End Sub
 
-    Private Sub menuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub mniUp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mniUp.Click
         ' Up does nothing at the root or on an empty path.
         If currentPath.Length <> 0 Then
             If currentPath <> ROOT Then
@@ -124,7 +124,7 @@ Public Class OpenFileDialogEx
         End If
     End Sub
 
-    Private Sub menuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub mniCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mniCancel.Click
         m_fileName = String.Empty
         Me.Close()
     End Sub
@@ -200,10 +200,10 @@ Public Class OpenFileDialogEx
             fileListView.Items.Add(Back)
         End If
 
-        For Each Directory As String In System.IO.Directory.GetDirectories(currentPath)
-            Dim item As New ListViewItem(System.IO.Path.GetFileName(Directory))
+        For Each DirectoryPath As String In System.IO.Directory.GetDirectories(currentPath)
+            Dim item As New ListViewItem(System.IO.Path.GetFileName(DirectoryPath))
 
-            Dim Info As New System.IO.FileInfo(Directory)
+            Dim Info As New System.IO.FileInfo(DirectoryPath)
             Dim Kind As FileSystemKind = GetKindFor(Info)
             Select Case Kind
                 Case FileSystemKind.StorageCard
@@ -215,15 +215,14 @@ Public Class OpenFileDialogEx
             ' The "0-" and "1-" prefixes make the sorted list put all folders before all
             ' files, each group ordered by name.
             CollRows.Add("0-" & item.Text, item)
-        Next Directory
+        Next DirectoryPath
 
-        For Each FileName As String In System.IO.Directory.GetFiles(currentPath, If(m_filter = String.Empty, "*.*", m_filter))
-            Dim item As New ListViewItem(System.IO.Path.GetFileName(FileName))
-            Dim Info As New System.IO.FileInfo(FileName)
+        For Each FilePath As String In System.IO.Directory.GetFiles(currentPath, If(m_filter = String.Empty, "*.*", m_filter))
+            Dim item As New ListViewItem(System.IO.Path.GetFileName(FilePath))
             item.ImageIndex = FileSystemIcon.File
             item.Tag = FileSystemKind.File
             CollRows.Add("1-" & item.Text, item)
-        Next FileName
+        Next FilePath
 
         For Each litem As ListViewItem In CollRows.Values
             fileListView.Items.Add(litem)
@@ -235,10 +234,10 @@ Public Class OpenFileDialogEx
     Private Function GetKindFor(ByVal info As FileSystemInfo) As FileSystemKind
         ' A directory that also has the Temporary attribute is shown as a storage card. This
         ' test must run before the plain Directory test, or storage cards would fall into it.
-        If (CInt(info.Attributes) And CInt(FileAttributes.Temporary Or FileAttributes.Directory)) = CInt(FileAttributes.Temporary Or FileAttributes.Directory) Then
+        If (info.Attributes And (FileAttributes.Temporary Or FileAttributes.Directory)) = (FileAttributes.Temporary Or FileAttributes.Directory) Then
             Return FileSystemKind.StorageCard
         End If
-        If (CInt(info.Attributes) And CInt(FileAttributes.Directory)) = CInt(FileAttributes.Directory) Then
+        If (info.Attributes And FileAttributes.Directory) = FileAttributes.Directory Then
             Return FileSystemKind.Directory
         End If
         Return FileSystemKind.File

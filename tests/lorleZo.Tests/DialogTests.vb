@@ -65,7 +65,7 @@ Public Class DialogTests
         Using Dlg As New OpenFileDialogEx With {.Filter = "*.*", .FileName = "x.png"}
             Dlg.Show()
             Assert.Contains("etc", Dlg.Controls.OfType(Of ListView).Single().Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
-            Dlg.MenuItem2.PerformClick()
+            Dlg.mniCancel.PerformClick()
             Assert.Equal("", Dlg.FileName)
         End Using
     End Sub
