@@ -339,10 +339,10 @@ Public Class Settings
     ''' </summary>
     Public Sub Save()
         If IO.File.Exists(m_settingsFilePath) Then IO.File.Copy(m_settingsFilePath, m_settingsFilePath & ".bak", True)
-        Using sr As New IO.StreamWriter(m_settingsFilePath, False)
+        Using sw As New IO.StreamWriter(m_settingsFilePath, False)
             If Not m_settings Is Nothing Then
                 For i As Integer = 0 To m_settings.Count - 1
-                    sr.WriteLine(Me.m_settings.Keys(i) & "=" & Me.m_settings.Values(i))
+                    sw.WriteLine(Me.m_settings.Keys(i) & "=" & Me.m_settings.Values(i))
                 Next i
             End If
             If Not m_icons Is Nothing Then
@@ -350,7 +350,7 @@ Public Class Settings
                     ' Icon fields must not contain "|", or Load will shift them into the wrong
                     ' fields. The flag is written as True/False, the color as an integer (White is
                     ' -1).
-                    sr.WriteLine("Icon=" & i.Name & "|" & i.Type & "|" & i.Image & "|" & i.Link & "|" & i.LinkArgs & "|" & i.OpenAnimation & "|" & i.OpenAnimationColor.ToArgb)
+                    sw.WriteLine("Icon=" & i.Name & "|" & i.Type & "|" & i.Image & "|" & i.Link & "|" & i.LinkArgs & "|" & i.OpenAnimation & "|" & i.OpenAnimationColor.ToArgb)
                 Next
             End If
         End Using
