@@ -29,14 +29,10 @@ Public Class ColorDialogEx
     If pbAllColors.ClientRectangle.Contains(e.X, e.Y) Then
       ManualChange = True
       Dim pt As Point = New Point(e.X, e.Y)
-      If e.X < 0 Then : pt.X = 0
-      End If
-      If e.X > bmp.Width - 1 Then : pt.X = My.Resources.Colors.Width - 1
-      End If
-      If e.Y < 0 Then : pt.Y = 0
-      End If
-      If e.Y > bmp.Height - 1 Then : pt.Y = My.Resources.Colors.Height - 1
-      End If
+      If e.X < 0 Then pt.X = 0
+      If e.X > bmp.Width - 1 Then pt.X = My.Resources.Colors.Width - 1
+      If e.Y < 0 Then pt.Y = 0
+      If e.Y > bmp.Height - 1 Then pt.Y = My.Resources.Colors.Height - 1
 
       Dim c As Color = bmp.GetPixel(pt.X, pt.Y)
       tbRed.Value = c.R
@@ -101,24 +97,15 @@ Public Class ColorDialogEx
 
       ' Empty or non-numeric text becomes 0 and anything above 255 becomes 255, e.g. "300" shows
       ' as 255. All three boxes are checked because any of them may have changed.
-      If txtRed.Text = String.Empty Then : txtRed.Text = 0
-      End If
-      If Not IsNumeric(txtRed.Text) Then : txtRed.Text = 0
-      End If
-      If CDbl(txtRed.Text) > 255 Then : txtRed.Text = 255
-      End If
-      If txtGreen.Text = String.Empty Then : txtGreen.Text = 0
-      End If
-      If Not IsNumeric(txtGreen.Text) Then : txtGreen.Text = 0
-      End If
-      If CDbl(txtGreen.Text) > 255 Then : txtGreen.Text = 255
-      End If
-      If txtBlue.Text = String.Empty Then : txtBlue.Text = 0
-      End If
-      If Not IsNumeric(txtBlue.Text) Then : txtBlue.Text = 0
-      End If
-      If CDbl(txtBlue.Text) > 255 Then : txtBlue.Text = 255
-      End If
+      If txtRed.Text = String.Empty Then txtRed.Text = 0
+      If Not IsNumeric(txtRed.Text) Then txtRed.Text = 0
+      If CDbl(txtRed.Text) > 255 Then txtRed.Text = 255
+      If txtGreen.Text = String.Empty Then txtGreen.Text = 0
+      If Not IsNumeric(txtGreen.Text) Then txtGreen.Text = 0
+      If CDbl(txtGreen.Text) > 255 Then txtGreen.Text = 255
+      If txtBlue.Text = String.Empty Then txtBlue.Text = 0
+      If Not IsNumeric(txtBlue.Text) Then txtBlue.Text = 0
+      If CDbl(txtBlue.Text) > 255 Then txtBlue.Text = 255
 
       ' CInt rounds fractions, so "12.6" gives 13.
       tbRed.Value = CInt(txtRed.Text)
